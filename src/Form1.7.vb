@@ -136,6 +136,14 @@ Partial Public Class Form1
         If list(29, 0) <> "" Then MenuItem29.Visible = True : MenuItem29.Text = Mid(list(29, 0), 1, Len(list(29, 0)) - 1)
         If list(30, 0) <> "" Then MenuItem30.Visible = True : MenuItem30.Text = Mid(list(30, 0), 1, Len(list(30, 0)) - 1)
 
+        ' Mono's MenuItem.Visible also shows every entry of a section it shows, so all entries are
+        ' hidden again here and only the filled ones are shown below.
+        For Each section As MenuItem In ContextMenu1.MenuItems
+            For Each entry As MenuItem In section.MenuItems
+                entry.Visible = False
+            Next
+        Next
+
         ' From here, MenuItemNaK shows entry K of section N verbatim, with no character removed.
         ' Each block below covers one entry number K for all 30 sections, and the same empty-slot
         ' rule applies. Windows Forms menus treat "&" in item text as a mnemonic prefix, so an
