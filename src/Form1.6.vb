@@ -66,6 +66,9 @@ Partial Public Class Form1
         ' Close must run before End, because End stops the process at once without closing events,
         ' and unflushed text would be lost.
         sw.Close()
+        ' The icon leaves the tray here, on the main thread: left to End, Mono removes it on the
+        ' finalizer thread, where that hangs or fails, and Windows leaves it behind in the tray.
+        NotifyIcon1.Visible = False
         End
     End Sub
 

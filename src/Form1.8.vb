@@ -6,12 +6,15 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' End stops the process at once without raising FormClosing or FormClosed and without running
-    ''' Dispose or Finalize, so no shutdown code in this form runs on this path. Of the handlers
+    ''' Dispose, so no shutdown code in this form runs on this path (Mono still runs finalizers,
+    ''' NotifyIcon1's among them). Of the handlers
     ''' here, this is the only one that ends the program; hiding the window does not. Text placed by
     ''' SetDataObject(object) is not kept after the process exits, so a snippet copied just before
     ''' quitting is gone from the clipboard afterwards.
     ''' </summary>
     Private Sub MIend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MIend.Click
+        ' As in Button1_Click: the icon leaves the tray on the main thread before End.
+        NotifyIcon1.Visible = False
         End
     End Sub
     ''' <summary>

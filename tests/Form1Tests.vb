@@ -186,11 +186,37 @@ Public Class Form1Tests
         Assert.EndsWith("http://homepage.example" & vbLf, File.ReadAllText(Path.Combine(dir, "opened")))
     End Sub
 
-    ' Runs Driver.Main in a child process, where End may end the process.
+    Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Declare Function XInternAtom Lib "libX11.so.6" (display As IntPtr, name As String, onlyIfExists As Integer) As IntPtr
+    Declare Function XGetSelectionOwner Lib "libX11.so.6" (display As IntPtr, selection As IntPtr) As IntPtr
+    Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+
+    ' Runs Driver.Main in a child process, where End may end the process, with Debian's trayer as
+    ' the system tray on the display, so that the icon docks as on a desktop.
     Shared Function RunDriver(job As String, dir As String) As Integer
-        Using p = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(Driver).Assembly.CodeBase).LocalPath & """ " & job & " """ & dir & """") With {.UseShellExecute = False})
-            Assert.True(p.WaitForExit(60000))
-            Return p.ExitCode
+        Using tray = Process.Start("trayer", "--edge top --align right")
+            Try
+                ' The tray is ready once it owns the display's system tray selection.
+                Dim x = XOpenDisplay(IntPtr.Zero)
+                Dim selection = XInternAtom(x, "_NET_SYSTEM_TRAY_S0", 0)
+                Dim until = DateTime.Now.AddSeconds(10)
+                Do While XGetSelectionOwner(x, selection) = IntPtr.Zero AndAlso DateTime.Now < until
+                    Thread.Sleep(50)
+                Loop
+                Assert.NotEqual(IntPtr.Zero, XGetSelectionOwner(x, selection))
+                XCloseDisplay(x)
+                Using p = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(Driver).Assembly.CodeBase).LocalPath & """ " & job & " """ & dir & """") With {.UseShellExecute = False})
+                    ' A docked icon that End leaves to the finalizer thread freezes the process
+                    ' until Mono gives up on that thread after about 40 s; a clean end takes 1 s.
+                    Dim ended = p.WaitForExit(20000)
+                    If Not ended Then p.Kill()
+                    Assert.True(ended, job & " left the process running")
+                    Return p.ExitCode
+                End Using
+            Finally
+                tray.Kill()
+                tray.WaitForExit()
+            End Try
         End Using
     End Function
 
