@@ -207,7 +207,7 @@ Public Class Form1Tests
                 XCloseDisplay(x)
                 Using p = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(Driver).Assembly.CodeBase).LocalPath & """ " & job & " """ & dir & """") With {.UseShellExecute = False})
                     ' A docked icon that End leaves to the finalizer thread freezes the process
-                    ' until Mono gives up on that thread after about 40 s; a clean end takes 1 s.
+                    ' until Mono gives up on that thread after about 40 s; a clean end takes under 1 s.
                     Dim ended = p.WaitForExit(20000)
                     If Not ended Then p.Kill()
                     Assert.True(ended, job & " left the process running")
