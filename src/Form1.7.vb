@@ -60,6 +60,13 @@ Partial Public Class Form1
         ' the folder holding the executable. If the file is not found, the text area stays as it
         ' is and no menu item is made visible by this handler.
         If File.Exists("data.dat") Then
+            ' The arrays are sized to the file first: a row for each heading on top of the 30 the
+            ' menu reads, and as many slots as the longest run of lines, so that every line fits.
+            Dim rows As Integer = 30, slots As Integer = 10, run As Integer = 0
+            For Each line As String In File.ReadAllLines("data.dat")
+                If InStr(line, "◆") <> 0 Then rows = rows + 1 : run = 0 Else run = run + 1 : slots = Math.Max(slots, run)
+            Next
+            ReDim list(rows, slots), myj(rows)
             sr = File.OpenText("data.dat")
             ' Peek returns -1 only at the end of the stream, so every line, including a final line
             ' without a line break, is read.
@@ -75,23 +82,23 @@ Partial Public Class Form1
                 If InStr(MyStr, "◆") <> 0 Then
                     ' Sections are numbered from 1 in file order. Slot 0 holds the heading, and
                     ' myj(myi) counts the entries stored so far for that section. Only sections 1
-                    ' to 30 are displayed or given menu items below.
+                    ' to 30 are given menu items below.
                     myi = myi + 1 : list(myi, 0) = MyStr : myj(myi) = 0
                 Else
                     ' Lines that come before the first heading have myi = 0. They are stored in
-                    ' row 0, which is never displayed and never put in a menu. Entries past the
-                    ' tenth in a section go beyond slot 10 and are likewise never shown.
+                    ' row 0, which is shown in the text but never put in a menu. Entries past the
+                    ' tenth in a section go beyond slot 10 and are likewise left out of the menu.
                     myj(myi) = myj(myi) + 1 : list(myi, myj(myi)) = MyStr
                 End If
             Loop
             ' The reader is closed before the TextBox is filled. Everything shown from here comes
             ' from the list array, not the file.
             sr.Close()
-            ' The text is rebuilt from the stored slots, not copied from the file. Each non-empty
-            ' heading or entry is followed by one CRLF, so blank lines from the file and any lines
-            ' before the first heading do not appear.
-            For i = 1 To 30
-                For j = 0 To 10
+            ' The text is rebuilt from all the stored slots, not copied from the file, so that
+            ' Button1 writes back every line read. Each non-empty heading or entry is followed by
+            ' one CRLF, so blank lines from the file do not appear.
+            For i = 0 To myi
+                For j = 0 To myj(i)
                     If list(i, j) <> "" Then
                         ' Assigning SelectedText inserts at the caret and replaces any current
                         ' selection. Successive assignments therefore add text in order after one

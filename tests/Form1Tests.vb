@@ -7,10 +7,11 @@ Public Class Form1Tests
     Const Saved = "Mine◆" & vbCrLf & "first" & vbCrLf & "second"
 
     ' Section 1 has a blank line (it takes slot 2) and an 11th entry, section 2 a padded entry,
-    ' section 19 two entries (its handlers are in Form1.9.vb); the 31st section is past the menu.
+    ' section 19 two entries (its handlers are in Form1.9.vb); the 31st section, past the menu, has
+    ' 101 entries.
     Shared ReadOnly Entries As String()() = Enumerable.Range(0, 32).Select(Function(n) If(n = 1,
         {"a1", "", "a3", "a4", "a5", "a6", "a7", "a8", "a9", "a10", "a11"},
-        If(n = 2, {"  b1  "}, If(n = 19, {"s1", "s2"}, If(n = 31, {"z1"}, New String() {}))))).ToArray()
+        If(n = 2, {"  b1  "}, If(n = 19, {"s1", "s2"}, If(n = 31, Enumerable.Range(1, 101).Select(Function(k) "z" & k).ToArray(), New String() {}))))).ToArray()
     Shared ReadOnly Sample As String = "before any heading" & vbCrLf & String.Concat(Enumerable.Range(1, 31).Select(
         Function(n) "H" & n & "◆" & vbCrLf & String.Concat(Entries(n).Select(Function(e) e & vbCrLf))))
 
@@ -52,10 +53,11 @@ Public Class Form1Tests
     <Fact>
     Sub StartLoadsDataIntoTextAndMenu()
         Fresh(Sample)
-        Dim want = ""
-        For n = 1 To 30
+        ' The window shows every line but blank ones, so that Button1 writes back the whole file.
+        Dim want = "before any heading" & vbCrLf
+        For n = 1 To 31
             want &= "H" & n & "◆" & vbCrLf
-            For Each e In Entries(n).Take(10).Select(Function(x) x.Trim()).Where(Function(x) x <> "")
+            For Each e In Entries(n).Select(Function(x) x.Trim()).Where(Function(x) x <> "")
                 want &= e & vbCrLf
             Next
         Next
