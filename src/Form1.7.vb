@@ -62,6 +62,7 @@ Partial Public Class Form1
         If File.Exists("data.dat") Then
             ' The arrays are sized to the file first: a row for each heading on top of the 30 the
             ' menu reads, and as many slots as the longest run of lines, so that every line fits.
+            ' ReDim leaves every slot Nothing, which the <> "" tests below treat as empty.
             Dim rows As Integer = 30, slots As Integer = 10, run As Integer = 0
             For Each line As String In File.ReadAllLines("data.dat")
                 If InStr(line, "◆") <> 0 Then rows = rows + 1 : run = 0 Else run = run + 1 : slots = Math.Max(slots, run)

@@ -6,8 +6,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' End stops the process at once without raising FormClosing or FormClosed and without running
-    ''' Dispose, so no shutdown code in this form runs on this path (Mono still runs finalizers,
-    ''' NotifyIcon1's among them). Of the handlers
+    ''' Dispose, so none of this form's shutdown code runs (Mono runs finalizers). Of the handlers
     ''' here, this is the only one that ends the program; hiding the window does not. Text placed by
     ''' SetDataObject(object) is not kept after the process exits, so a snippet copied just before
     ''' quitting is gone from the clipboard afterwards.
