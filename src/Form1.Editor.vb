@@ -6,24 +6,6 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " ゲッターセッター関数 "
-
-#Region " メニューアイテム "
-#Region " 葉アイテム,枝アイテム,葉アイテム1a "
-
-#End Region
-#Region " 葉アイテム,枝アイテム,葉アイテム2a "
-#End Region
-#Region " 葉アイテム,枝アイテム,葉アイテム3a "
-#End Region
-#Region " 葉アイテム,枝アイテム,葉アイテム4a "
-#End Region
-#Region " 葉アイテム,枝アイテム,葉アイテム5a "
-#End Region
-#End Region
-
-#End Region
-
     ''' <summary>
     ''' InitializeComponent must run before any control is used, because the WithEvents fields stay
     ''' Nothing until it creates them.

@@ -7,7 +7,7 @@ Public Class Form1Tests
     Const Saved = "Mine◆" & vbCrLf & "first" & vbCrLf & "second"
 
     ' Section 1 has a blank line (it takes slot 2) and an 11th entry, section 2 a padded entry,
-    ' section 19 two entries (its handlers are in Form1.9.vb); the 31st section, past the menu, has
+    ' section 19 two entries (their handlers lie in two files); the 31st section, past the menu, has
     ' 101 entries.
     Shared ReadOnly Entries As String()() = Enumerable.Range(0, 32).Select(Function(n) If(n = 1,
         {"a1", "", "a3", "a4", "a5", "a6", "a7", "a8", "a9", "a10", "a11"},
