@@ -76,7 +76,7 @@ Partial Public Class Form1
                 ' "". It still uses up an entry slot, but it is skipped when the text is displayed
                 ' and when menu items are filled. As a result, such a line shifts the following
                 ' entries to later menu items.
-                MyStr = Trim(sr.ReadLine.ToString)
+                MyStr = Trim(sr.ReadLine)
                 ' InStr returns a 1-based position, or 0 when the character is absent. A line
                 ' containing the diamond anywhere, not just at the end, therefore starts a new
                 ' section.
