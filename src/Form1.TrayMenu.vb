@@ -662,8 +662,8 @@ Partial Public Class Form1
         Clipboard.SetDataObject(MenuItem18a10.Text)
     End Sub
     ''' <summary>
-    ''' This handler stands alone in its block but keeps the same rule: the item in its Handles
-    ''' clause is the item whose Text it copies.
+    ''' Same rule as the first block: the item in its Handles clause is the item whose Text it
+    ''' copies. The other handlers of section 19 are in Form1.EntriesAndRegistration.vb.
     ''' </summary>
     Private Sub MenuItem19a1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19a1.Click
         Clipboard.SetDataObject(MenuItem19a1.Text)
