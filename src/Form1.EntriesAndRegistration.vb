@@ -1,7 +1,5 @@
 Imports Microsoft.VisualBasic
 Imports Microsoft.Win32
-Imports System.Drawing.Printing
-Imports System.Drawing.Imaging
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

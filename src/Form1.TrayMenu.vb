@@ -1,6 +1,4 @@
-Imports Vb = Microsoft.VisualBasic
 Imports System
-Imports System.Data.OleDb
 Imports System.Windows.Forms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
