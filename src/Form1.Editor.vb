@@ -4,7 +4,6 @@ Option Explicit On
 Imports System.IO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' InitializeComponent must run before any control is used, because the WithEvents fields stay

@@ -2,7 +2,6 @@ Imports Microsoft.VisualBasic
 Imports Microsoft.Win32
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Each menu handler copies its own item's caption, so the phrase on the clipboard is always

@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' This handler does the one-time startup work. It reads or creates the stored registration
     ''' values, adjusts the layout when they match, loads data.dat into TextBox1, and fills the

@@ -1,7 +1,6 @@
 Imports System
 Imports System.Windows.Forms
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' End stops the process at once without raising FormClosing or FormClosed and without running
     ''' Dispose, so none of this form's shutdown code runs (Mono runs finalizers). Of the handlers
